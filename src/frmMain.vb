@@ -68,44 +68,44 @@ Public Class frmMain
             Dim rho As Double = 0.0000017 ' Ω.cm
             Dim alpha As Double = 0.0039 ' 1/℃ Copper Temp Coefficient
 
-            Dim area_mils As Object
-            Dim area_um As Object
+            Dim area As Object
+            Dim trace_width As Object
             Dim resistance As Object
             Dim voltage As Object
             Dim power As Object
-            Dim area_mils2 As Object
-            Dim area_um2 As Object
+            Dim area2 As Object
+            Dim trace_width2 As Object
             '  Internal Layer
-            area_mils = A_internal(curA, curTr)
+            area = A_internal(curA, curTr)
             '  Convert from mils^2 to cm^2 
-            area_mils = area_mils * 2.54 * 2.54 / 1000000 ' cm^2
+            area = area * 2.54 * 2.54 / 1000000 ' cm^2
             '  Convert cm^2 to width in the selected unit
-            area_um = (area_mils / curThick) / conv_Width(cboTraceWidthUnit.SelectedIndex) '  
+            trace_width = (area / curThick) / conv_Width(cboTraceWidthUnit.SelectedIndex) '  
             ' Resistance is scaled from 25 °C to this temperature. Ambient 25 and rise 10 give a
             ' factor of 1 + 0.0039*10 = 1.039.
             Dim temp As Decimal = (1 * curTa + 1 * curTr) ' Surface Temperature
             '  Resistance
-            resistance = (rho * curL / area_mils) * (1 + alpha * (temp - 25)) ' Ω
+            resistance = (rho * curL / area) * (1 + alpha * (temp - 25)) ' Ω
             '  Voltage
             voltage = resistance * curA ' V
             '  Power
             power = curA * curA * resistance ' W
 
             ' External Layer
-            area_mils2 = A_external(curA, curTr)
+            area2 = A_external(curA, curTr)
             '  Convert from mils^2 to cm^2
-            area_mils2 = area_mils2 * 2.54 * 2.54 / 1000000 ' cm^2
+            area2 = area2 * 2.54 * 2.54 / 1000000 ' cm^2
             '  Convert cm^2 to width in the selected unit
-            area_um2 = (area_mils2 / curThick) / conv_Width(cboTraceWidthUnit.SelectedIndex)
+            trace_width2 = (area2 / curThick) / conv_Width(cboTraceWidthUnit.SelectedIndex)
             '  Resistance
-            Dim resistance2 = (rho * curL / area_mils2) * (1 + alpha * (temp - 25)) ' Ω
+            Dim resistance2 = (rho * curL / area2) * (1 + alpha * (temp - 25)) ' Ω
             '  Voltage
             Dim voltage2 = resistance2 * curA ' V
             '  Power
             Dim power2 = curA * curA * resistance2 ' W
 
-            txtTraceWidthInternal.Text = area_um
-            txtTraceWidthExternal.Text = area_um2
+            txtTraceWidthInternal.Text = trace_width
+            txtTraceWidthExternal.Text = trace_width2
             txtResistanceInternal.Text = resistance
             txtResistanceExternal.Text = resistance2
             txtVoltageDropInternal.Text = voltage
